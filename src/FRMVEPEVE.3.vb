@@ -6,7 +6,6 @@ Imports SytaVan.CLN__STD
 Partial Public Class FRMVEPEVE
     Inherits FRM__CHIL
     'Dichiarazioni di Proprietà Entity
-    Public WithEvents SolnonexBarManager1 As SOLNONEXBarManager
 
 
 #Region "Codice Righe"
@@ -35,7 +34,7 @@ Partial Public Class FRMVEPEVE
         Dim strErr As String = ""
         Dim oEn As Object = Nothing
         ' On failure the form is already built, but the error is shown and False returned.
-        If Not SOLNONEXIstanziaDll(oApp.ServerDir, oApp.NetDir, "BNVEPEVE", "BEVEPEVE", oEn, strErr, False, "", "") Then
+        If Not NTSIstanziaDll(oApp.ServerDir, oApp.NetDir, "BNVEPEVE", "BEVEPEVE", oEn, strErr, False, "", "") Then
             oApp.MsgBoxErr(oApp.Tr(Me, 128050437330625000, "ERRORE in fase di creazione Entity:" & vbCrLf & "|" & strErr & "|"))
             Return False
         End If
@@ -48,7 +47,7 @@ Partial Public Class FRMVEPEVE
         ' GestisciEventiEntity.
         AddHandler oClePeve.RemoteEvent, AddressOf GestisciEventiEntity
 
-        If Not oClePeve.Init(oApp, SOLNONEXScript, oMenu.oCleComm, "", bRemoting, strRemoteServer, strRemotePort) Then
+        If Not oClePeve.Init(oApp, NTSScript, oMenu.oCleComm, "", bRemoting, strRemoteServer, strRemotePort) Then
             Return False
         End If
 

@@ -11,10 +11,10 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_caustom
         '
-        Me.edTb_caustom.SOLNONEXDbField = ""
-        Me.edTb_caustom.SOLNONEXFormat = "0"
-        Me.edTb_caustom.SOLNONEXForzaVisZoom = False
-        Me.edTb_caustom.SOLNONEXOldValue = ""
+        Me.edTb_caustom.NTSDbField = ""
+        Me.edTb_caustom.NTSFormat = "0"
+        Me.edTb_caustom.NTSForzaVisZoom = False
+        Me.edTb_caustom.NTSOldValue = ""
         Me.edTb_caustom.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_caustom.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_caustom.Properties.Appearance.Options.UseTextOptions = True
@@ -36,7 +36,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_caustom.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_caustom.Location = New System.Drawing.Point(13, 138)
         Me.lbTb_caustom.Name = "lbTb_caustom"
-        Me.lbTb_caustom.SOLNONEXDbField = ""
+        Me.lbTb_caustom.NTSDbField = ""
         Me.lbTb_caustom.Size = New System.Drawing.Size(118, 13)
         Me.lbTb_caustom.TabIndex = 106
         Me.lbTb_caustom.Text = "Causale storno Omaggi"
@@ -49,7 +49,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_caucorr.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_caucorr.Location = New System.Drawing.Point(311, 113)
         Me.lbXx_caucorr.Name = "lbXx_caucorr"
-        Me.lbXx_caucorr.SOLNONEXDbField = ""
+        Me.lbXx_caucorr.NTSDbField = ""
         Me.lbXx_caucorr.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_caucorr.TabIndex = 105
         Me.lbXx_caucorr.Tooltip = ""
@@ -60,10 +60,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_caucorr.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caucorr.Location = New System.Drawing.Point(236, 113)
         Me.edTb_caucorr.Name = "edTb_caucorr"
-        Me.edTb_caucorr.SOLNONEXDbField = ""
-        Me.edTb_caucorr.SOLNONEXFormat = "0"
-        Me.edTb_caucorr.SOLNONEXForzaVisZoom = False
-        Me.edTb_caucorr.SOLNONEXOldValue = ""
+        Me.edTb_caucorr.NTSDbField = ""
+        Me.edTb_caucorr.NTSFormat = "0"
+        Me.edTb_caucorr.NTSForzaVisZoom = False
+        Me.edTb_caucorr.NTSOldValue = ""
         Me.edTb_caucorr.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_caucorr.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_caucorr.Properties.Appearance.Options.UseTextOptions = True
@@ -85,7 +85,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_caucorr.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_caucorr.Location = New System.Drawing.Point(13, 116)
         Me.lbTb_caucorr.Name = "lbTb_caucorr"
-        Me.lbTb_caucorr.SOLNONEXDbField = ""
+        Me.lbTb_caucorr.NTSDbField = ""
         Me.lbTb_caucorr.Size = New System.Drawing.Size(155, 13)
         Me.lbTb_caucorr.TabIndex = 103
         Me.lbTb_caucorr.Text = "Causale emissione Corrispettivi"
@@ -98,7 +98,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_cauinc.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_cauinc.Location = New System.Drawing.Point(311, 91)
         Me.lbXx_cauinc.Name = "lbXx_cauinc"
-        Me.lbXx_cauinc.SOLNONEXDbField = ""
+        Me.lbXx_cauinc.NTSDbField = ""
         Me.lbXx_cauinc.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_cauinc.TabIndex = 102
         Me.lbXx_cauinc.Tooltip = ""
@@ -109,10 +109,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_cauinc.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_cauinc.Location = New System.Drawing.Point(236, 91)
         Me.edTb_cauinc.Name = "edTb_cauinc"
-        Me.edTb_cauinc.SOLNONEXDbField = ""
-        Me.edTb_cauinc.SOLNONEXFormat = "0"
-        Me.edTb_cauinc.SOLNONEXForzaVisZoom = False
-        Me.edTb_cauinc.SOLNONEXOldValue = ""
+        Me.edTb_cauinc.NTSDbField = ""
+        Me.edTb_cauinc.NTSFormat = "0"
+        Me.edTb_cauinc.NTSForzaVisZoom = False
+        Me.edTb_cauinc.NTSOldValue = ""
         Me.edTb_cauinc.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_cauinc.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_cauinc.Properties.Appearance.Options.UseTextOptions = True
@@ -134,7 +134,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_Cauinc.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_Cauinc.Location = New System.Drawing.Point(13, 94)
         Me.lbTb_Cauinc.Name = "lbTb_Cauinc"
-        Me.lbTb_Cauinc.SOLNONEXDbField = ""
+        Me.lbTb_Cauinc.NTSDbField = ""
         Me.lbTb_Cauinc.Size = New System.Drawing.Size(85, 13)
         Me.lbTb_Cauinc.TabIndex = 100
         Me.lbTb_Cauinc.Text = "Causale Incasso"
@@ -147,7 +147,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_caunoaf.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_caunoaf.Location = New System.Drawing.Point(311, 69)
         Me.lbXx_caunoaf.Name = "lbXx_caunoaf"
-        Me.lbXx_caunoaf.SOLNONEXDbField = ""
+        Me.lbXx_caunoaf.NTSDbField = ""
         Me.lbXx_caunoaf.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_caunoaf.TabIndex = 99
         Me.lbXx_caunoaf.Tooltip = ""
@@ -158,10 +158,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_caunoaf.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caunoaf.Location = New System.Drawing.Point(236, 69)
         Me.edTb_caunoaf.Name = "edTb_caunoaf"
-        Me.edTb_caunoaf.SOLNONEXDbField = ""
-        Me.edTb_caunoaf.SOLNONEXFormat = "0"
-        Me.edTb_caunoaf.SOLNONEXForzaVisZoom = False
-        Me.edTb_caunoaf.SOLNONEXOldValue = ""
+        Me.edTb_caunoaf.NTSDbField = ""
+        Me.edTb_caunoaf.NTSFormat = "0"
+        Me.edTb_caunoaf.NTSForzaVisZoom = False
+        Me.edTb_caunoaf.NTSOldValue = ""
         Me.edTb_caunoaf.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_caunoaf.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_caunoaf.Properties.Appearance.Options.UseTextOptions = True
@@ -183,7 +183,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_caunoaf.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_caunoaf.Location = New System.Drawing.Point(13, 72)
         Me.lbTb_caunoaf.Name = "lbTb_caunoaf"
-        Me.lbTb_caunoaf.SOLNONEXDbField = ""
+        Me.lbTb_caunoaf.NTSDbField = ""
         Me.lbTb_caunoaf.Size = New System.Drawing.Size(192, 13)
         Me.lbTb_caunoaf.TabIndex = 97
         Me.lbTb_caunoaf.Text = "Causale Note di Accredito sospensione"
@@ -196,7 +196,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_caunoac.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_caunoac.Location = New System.Drawing.Point(311, 47)
         Me.lbXx_caunoac.Name = "lbXx_caunoac"
-        Me.lbXx_caunoac.SOLNONEXDbField = ""
+        Me.lbXx_caunoac.NTSDbField = ""
         Me.lbXx_caunoac.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_caunoac.TabIndex = 96
         Me.lbXx_caunoac.Tooltip = ""
@@ -207,10 +207,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_caunoac.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caunoac.Location = New System.Drawing.Point(236, 47)
         Me.edTb_caunoac.Name = "edTb_caunoac"
-        Me.edTb_caunoac.SOLNONEXDbField = ""
-        Me.edTb_caunoac.SOLNONEXFormat = "0"
-        Me.edTb_caunoac.SOLNONEXForzaVisZoom = False
-        Me.edTb_caunoac.SOLNONEXOldValue = ""
+        Me.edTb_caunoac.NTSDbField = ""
+        Me.edTb_caunoac.NTSFormat = "0"
+        Me.edTb_caunoac.NTSForzaVisZoom = False
+        Me.edTb_caunoac.NTSOldValue = ""
         Me.edTb_caunoac.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_caunoac.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_caunoac.Properties.Appearance.Options.UseTextOptions = True
@@ -232,7 +232,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_caunoac.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_caunoac.Location = New System.Drawing.Point(13, 50)
         Me.lbTb_caunoac.Name = "lbTb_caunoac"
-        Me.lbTb_caunoac.SOLNONEXDbField = ""
+        Me.lbTb_caunoac.NTSDbField = ""
         Me.lbTb_caunoac.Size = New System.Drawing.Size(130, 13)
         Me.lbTb_caunoac.TabIndex = 94
         Me.lbTb_caunoac.Text = "Causale Note di Accredito"
@@ -245,7 +245,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_cauemfs.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_cauemfs.Location = New System.Drawing.Point(311, 25)
         Me.lbXx_cauemfs.Name = "lbXx_cauemfs"
-        Me.lbXx_cauemfs.SOLNONEXDbField = ""
+        Me.lbXx_cauemfs.NTSDbField = ""
         Me.lbXx_cauemfs.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_cauemfs.TabIndex = 93
         Me.lbXx_cauemfs.Tooltip = ""
@@ -256,10 +256,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_cauemfs.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_cauemfs.Location = New System.Drawing.Point(236, 25)
         Me.edTb_cauemfs.Name = "edTb_cauemfs"
-        Me.edTb_cauemfs.SOLNONEXDbField = ""
-        Me.edTb_cauemfs.SOLNONEXFormat = "0"
-        Me.edTb_cauemfs.SOLNONEXForzaVisZoom = False
-        Me.edTb_cauemfs.SOLNONEXOldValue = ""
+        Me.edTb_cauemfs.NTSDbField = ""
+        Me.edTb_cauemfs.NTSFormat = "0"
+        Me.edTb_cauemfs.NTSForzaVisZoom = False
+        Me.edTb_cauemfs.NTSOldValue = ""
         Me.edTb_cauemfs.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_cauemfs.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_cauemfs.Properties.Appearance.Options.UseTextOptions = True
@@ -281,7 +281,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_cauemfs.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_cauemfs.Location = New System.Drawing.Point(13, 28)
         Me.lbTb_cauemfs.Name = "lbTb_cauemfs"
-        Me.lbTb_cauemfs.SOLNONEXDbField = ""
+        Me.lbTb_cauemfs.NTSDbField = ""
         Me.lbTb_cauemfs.Size = New System.Drawing.Size(195, 13)
         Me.lbTb_cauemfs.TabIndex = 91
         Me.lbTb_cauemfs.Text = "Causale emissione Fatture sospensione"
@@ -294,7 +294,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_cauemft.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_cauemft.Location = New System.Drawing.Point(311, 3)
         Me.lbXx_cauemft.Name = "lbXx_cauemft"
-        Me.lbXx_cauemft.SOLNONEXDbField = ""
+        Me.lbXx_cauemft.NTSDbField = ""
         Me.lbXx_cauemft.Size = New System.Drawing.Size(386, 20)
         Me.lbXx_cauemft.TabIndex = 90
         Me.lbXx_cauemft.Tooltip = ""
@@ -305,10 +305,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_cauemft.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_cauemft.Location = New System.Drawing.Point(236, 3)
         Me.edTb_cauemft.Name = "edTb_cauemft"
-        Me.edTb_cauemft.SOLNONEXDbField = ""
-        Me.edTb_cauemft.SOLNONEXFormat = "0"
-        Me.edTb_cauemft.SOLNONEXForzaVisZoom = False
-        Me.edTb_cauemft.SOLNONEXOldValue = ""
+        Me.edTb_cauemft.NTSDbField = ""
+        Me.edTb_cauemft.NTSFormat = "0"
+        Me.edTb_cauemft.NTSForzaVisZoom = False
+        Me.edTb_cauemft.NTSOldValue = ""
         Me.edTb_cauemft.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_cauemft.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_cauemft.Properties.Appearance.Options.UseTextOptions = True
@@ -330,21 +330,21 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_cauemft.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_cauemft.Location = New System.Drawing.Point(13, 6)
         Me.lbTb_cauemft.Name = "lbTb_cauemft"
-        Me.lbTb_cauemft.SOLNONEXDbField = ""
+        Me.lbTb_cauemft.NTSDbField = ""
         Me.lbTb_cauemft.Size = New System.Drawing.Size(133, 13)
         Me.lbTb_cauemft.TabIndex = 81
         Me.lbTb_cauemft.Text = "Causale emissione Fatture"
         Me.lbTb_cauemft.Tooltip = ""
         Me.lbTb_cauemft.UseMnemonic = False
         '
-        'SolnonexTabPage2
+        'NtsTabPage2
         '
-        Me.SolnonexTabPage2.AllowDrop = True
-        Me.SolnonexTabPage2.Controls.Add(Me.pnPeve2)
-        Me.SolnonexTabPage2.Enable = True
-        Me.SolnonexTabPage2.Name = "SolnonexTabPage2"
-        Me.SolnonexTabPage2.Size = New System.Drawing.Size(715, 279)
-        Me.SolnonexTabPage2.Text = "Pagina &2"
+        Me.NtsTabPage2.AllowDrop = True
+        Me.NtsTabPage2.Controls.Add(Me.pnPeve2)
+        Me.NtsTabPage2.Enable = True
+        Me.NtsTabPage2.Name = "NtsTabPage2"
+        Me.NtsTabPage2.Size = New System.Drawing.Size(715, 279)
+        Me.NtsTabPage2.Text = "Pagina &2"
         '
         'pnPeve2
         '
@@ -388,10 +388,10 @@ Partial Class FRMVEPEVE_F
         Me.pnPeve2.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.UltraFlat
         Me.pnPeve2.LookAndFeel.UseDefaultLookAndFeel = False
         Me.pnPeve2.Name = "pnPeve2"
-        Me.pnPeve2.SOLNONEXActiveTrasparency = True
+        Me.pnPeve2.NTSActiveTrasparency = True
         Me.pnPeve2.Size = New System.Drawing.Size(715, 279)
         Me.pnPeve2.TabIndex = 0
-        Me.pnPeve2.Text = "SolnonexPanel1"
+        Me.pnPeve2.Text = "NtsPanel1"
         '
         'lbXx_contimba
         '
@@ -399,7 +399,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_contimba.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_contimba.Location = New System.Drawing.Point(330, 201)
         Me.lbXx_contimba.Name = "lbXx_contimba"
-        Me.lbXx_contimba.SOLNONEXDbField = ""
+        Me.lbXx_contimba.NTSDbField = ""
         Me.lbXx_contimba.Size = New System.Drawing.Size(380, 20)
         Me.lbXx_contimba.TabIndex = 120
         Me.lbXx_contimba.Tooltip = ""
@@ -410,10 +410,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_contimba.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_contimba.Location = New System.Drawing.Point(236, 201)
         Me.edTb_contimba.Name = "edTb_contimba"
-        Me.edTb_contimba.SOLNONEXDbField = ""
-        Me.edTb_contimba.SOLNONEXFormat = "0"
-        Me.edTb_contimba.SOLNONEXForzaVisZoom = False
-        Me.edTb_contimba.SOLNONEXOldValue = ""
+        Me.edTb_contimba.NTSDbField = ""
+        Me.edTb_contimba.NTSFormat = "0"
+        Me.edTb_contimba.NTSForzaVisZoom = False
+        Me.edTb_contimba.NTSOldValue = ""
         Me.edTb_contimba.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_contimba.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_contimba.Properties.Appearance.Options.UseTextOptions = True
@@ -435,7 +435,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_contimba.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_contimba.Location = New System.Drawing.Point(13, 204)
         Me.lbTb_contimba.Name = "lbTb_contimba"
-        Me.lbTb_contimba.SOLNONEXDbField = ""
+        Me.lbTb_contimba.NTSDbField = ""
         Me.lbTb_contimba.Size = New System.Drawing.Size(164, 13)
         Me.lbTb_contimba.TabIndex = 119
         Me.lbTb_contimba.Text = "Conto contropartita spese imballi"
@@ -448,7 +448,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_conclpriv.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_conclpriv.Location = New System.Drawing.Point(330, 179)
         Me.lbXx_conclpriv.Name = "lbXx_conclpriv"
-        Me.lbXx_conclpriv.SOLNONEXDbField = ""
+        Me.lbXx_conclpriv.NTSDbField = ""
         Me.lbXx_conclpriv.Size = New System.Drawing.Size(380, 20)
         Me.lbXx_conclpriv.TabIndex = 117
         Me.lbXx_conclpriv.Tooltip = ""
@@ -459,10 +459,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_conclpriv.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conclpriv.Location = New System.Drawing.Point(236, 179)
         Me.edTb_conclpriv.Name = "edTb_conclpriv"
-        Me.edTb_conclpriv.SOLNONEXDbField = ""
-        Me.edTb_conclpriv.SOLNONEXFormat = "0"
-        Me.edTb_conclpriv.SOLNONEXForzaVisZoom = False
-        Me.edTb_conclpriv.SOLNONEXOldValue = ""
+        Me.edTb_conclpriv.NTSDbField = ""
+        Me.edTb_conclpriv.NTSFormat = "0"
+        Me.edTb_conclpriv.NTSForzaVisZoom = False
+        Me.edTb_conclpriv.NTSOldValue = ""
         Me.edTb_conclpriv.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_conclpriv.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_conclpriv.Properties.Appearance.Options.UseTextOptions = True
@@ -484,7 +484,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_conclpriv.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_conclpriv.Location = New System.Drawing.Point(13, 182)
         Me.lbTb_conclpriv.Name = "lbTb_conclpriv"
-        Me.lbTb_conclpriv.SOLNONEXDbField = ""
+        Me.lbTb_conclpriv.NTSDbField = ""
         Me.lbTb_conclpriv.Size = New System.Drawing.Size(142, 13)
         Me.lbTb_conclpriv.TabIndex = 116
         Me.lbTb_conclpriv.Text = "Codice conto Cliente privato"
@@ -497,7 +497,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_concauz.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_concauz.Location = New System.Drawing.Point(330, 157)
         Me.lbXx_concauz.Name = "lbXx_concauz"
-        Me.lbXx_concauz.SOLNONEXDbField = ""
+        Me.lbXx_concauz.NTSDbField = ""
         Me.lbXx_concauz.Size = New System.Drawing.Size(380, 20)
         Me.lbXx_concauz.TabIndex = 114
         Me.lbXx_concauz.Tooltip = ""
@@ -508,10 +508,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_concauz.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_concauz.Location = New System.Drawing.Point(236, 157)
         Me.edTb_concauz.Name = "edTb_concauz"
-        Me.edTb_concauz.SOLNONEXDbField = ""
-        Me.edTb_concauz.SOLNONEXFormat = "0"
-        Me.edTb_concauz.SOLNONEXForzaVisZoom = False
-        Me.edTb_concauz.SOLNONEXOldValue = ""
+        Me.edTb_concauz.NTSDbField = ""
+        Me.edTb_concauz.NTSFormat = "0"
+        Me.edTb_concauz.NTSForzaVisZoom = False
+        Me.edTb_concauz.NTSOldValue = ""
         Me.edTb_concauz.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_concauz.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_concauz.Properties.Appearance.Options.UseTextOptions = True
@@ -533,7 +533,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_concauz.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_concauz.Location = New System.Drawing.Point(13, 160)
         Me.lbTb_concauz.Name = "lbTb_concauz"
-        Me.lbTb_concauz.SOLNONEXDbField = ""
+        Me.lbTb_concauz.NTSDbField = ""
         Me.lbTb_concauz.Size = New System.Drawing.Size(172, 13)
         Me.lbTb_concauz.TabIndex = 113
         Me.lbTb_concauz.Text = "Conto contropartita Cauzioni vuoti"
@@ -546,7 +546,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_conriac.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_conriac.Location = New System.Drawing.Point(330, 136)
         Me.lbXx_conriac.Name = "lbXx_conriac"
-        Me.lbXx_conriac.SOLNONEXDbField = ""
+        Me.lbXx_conriac.NTSDbField = ""
         Me.lbXx_conriac.Size = New System.Drawing.Size(369, 20)
         Me.lbXx_conriac.TabIndex = 111
         Me.lbXx_conriac.Tooltip = ""
@@ -557,10 +557,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_conriac.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conriac.Location = New System.Drawing.Point(236, 135)
         Me.edTb_conriac.Name = "edTb_conriac"
-        Me.edTb_conriac.SOLNONEXDbField = ""
-        Me.edTb_conriac.SOLNONEXFormat = "0"
-        Me.edTb_conriac.SOLNONEXForzaVisZoom = False
-        Me.edTb_conriac.SOLNONEXOldValue = ""
+        Me.edTb_conriac.NTSDbField = ""
+        Me.edTb_conriac.NTSFormat = "0"
+        Me.edTb_conriac.NTSForzaVisZoom = False
+        Me.edTb_conriac.NTSOldValue = ""
         Me.edTb_conriac.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_conriac.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_conriac.Properties.Appearance.Options.UseTextOptions = True
@@ -582,7 +582,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_conriac.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_conriac.Location = New System.Drawing.Point(13, 138)
         Me.lbTb_conriac.Name = "lbTb_conriac"
-        Me.lbTb_conriac.SOLNONEXDbField = ""
+        Me.lbTb_conriac.NTSDbField = ""
         Me.lbTb_conriac.Size = New System.Drawing.Size(217, 13)
         Me.lbTb_conriac.TabIndex = 110
         Me.lbTb_conriac.Text = "Conto contropartita Ricavi spese accessorie"
@@ -595,7 +595,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_conriin.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_conriin.Location = New System.Drawing.Point(330, 113)
         Me.lbXx_conriin.Name = "lbXx_conriin"
-        Me.lbXx_conriin.SOLNONEXDbField = ""
+        Me.lbXx_conriin.NTSDbField = ""
         Me.lbXx_conriin.Size = New System.Drawing.Size(369, 20)
         Me.lbXx_conriin.TabIndex = 108
         Me.lbXx_conriin.Tooltip = ""
@@ -606,10 +606,10 @@ Partial Class FRMVEPEVE_F
         Me.edTb_conriin.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conriin.Location = New System.Drawing.Point(236, 113)
         Me.edTb_conriin.Name = "edTb_conriin"
-        Me.edTb_conriin.SOLNONEXDbField = ""
-        Me.edTb_conriin.SOLNONEXFormat = "0"
-        Me.edTb_conriin.SOLNONEXForzaVisZoom = False
-        Me.edTb_conriin.SOLNONEXOldValue = ""
+        Me.edTb_conriin.NTSDbField = ""
+        Me.edTb_conriin.NTSFormat = "0"
+        Me.edTb_conriin.NTSForzaVisZoom = False
+        Me.edTb_conriin.NTSOldValue = ""
         Me.edTb_conriin.Properties.Appearance.BackColor = System.Drawing.Color.White
         Me.edTb_conriin.Properties.Appearance.Options.UseBackColor = True
         Me.edTb_conriin.Properties.Appearance.Options.UseTextOptions = True
@@ -631,7 +631,7 @@ Partial Class FRMVEPEVE_F
         Me.lbTb_conriin.BackColor = System.Drawing.Color.Transparent
         Me.lbTb_conriin.Location = New System.Drawing.Point(13, 116)
         Me.lbTb_conriin.Name = "lbTb_conriin"
-        Me.lbTb_conriin.SOLNONEXDbField = ""
+        Me.lbTb_conriin.NTSDbField = ""
         Me.lbTb_conriin.Size = New System.Drawing.Size(202, 13)
         Me.lbTb_conriin.TabIndex = 107
         Me.lbTb_conriin.Text = "Conto contropartita Ricavi spese incasso"
@@ -644,7 +644,7 @@ Partial Class FRMVEPEVE_F
         Me.lbXx_conribo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbXx_conribo.Location = New System.Drawing.Point(330, 91)
         Me.lbXx_conribo.Name = "lbXx_conribo"
-        Me.lbXx_conribo.SOLNONEXDbField = ""
+        Me.lbXx_conribo.NTSDbField = ""
         Me.lbXx_conribo.Size = New System.Drawing.Size(369, 20)
         Me.lbXx_conribo.TabIndex = 105
         Me.lbXx_conribo.Tooltip = ""

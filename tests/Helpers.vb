@@ -1,0 +1,46 @@
+''' <summary>Opens the forms as the menu does, on a database made from the shipped scripts, and answers modal windows as a user would.</summary>
+Friend Module Helpers
+
+    ''' <summary>An application on a new database in a temporary folder.</summary>
+    Friend Function NewApp() As CLE__APP
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath, IO.Path.GetRandomFileName)
+        IO.Directory.CreateDirectory(strDir)
+        Return New CLE__APP With {.Ditta = "PROVA", .DbFile = IO.Path.Combine(strDir, "test.db"), .ErrorLogFile = IO.Path.Combine(strDir, "errors.log")}
+    End Function
+
+    ''' <summary>Opens child form strForm for a company through the menu, as the start does.</summary>
+    Friend Function Apri(ByVal strForm As String, Optional ByVal oApp As CLE__APP = Nothing, Optional ByVal strDitta As String = "PROVA") As FRM__CHIL
+        Dim oMenu As New CLE__MENU(If(oApp, NewApp()))
+        Dim frm As FRM__CHIL = oMenu.RunChild("SytaVan", strForm, "", strDitta, "", "BNVEPEVE", New CLE__CLDP, "", True, True)
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>The control named strName in frm.</summary>
+    Friend Function Ctl(Of T As Control)(ByVal frm As Form, ByVal strName As String) As T
+        Return CType(frm.Controls.Find(strName, True)(0), T)
+    End Function
+
+    ''' <summary>Runs oAction; when a modal window opens meanwhile, oAnswer answers it. Returns the window's caption and text.</summary>
+    Friend Function Answer(ByVal oAction As Action, ByVal oAnswer As Action(Of Form)) As String
+        Dim strSeen As String = Nothing
+        Dim aBefore As Form() = Application.OpenForms.Cast(Of Form).ToArray
+        Dim oTimer As New Timer With {.Interval = 100}
+        AddHandler oTimer.Tick, Sub()
+                                    Dim frmModal As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso Not aBefore.Contains(f))
+                                    If frmModal Is Nothing Then Return
+                                    oTimer.Stop()
+                                    strSeen = frmModal.Text & "|" & String.Join("|", AllTexts(frmModal))
+                                    oAnswer(frmModal)
+                                End Sub
+        oTimer.Start()
+        oAction()
+        oTimer.Stop()
+        Return strSeen
+    End Function
+
+    Private Function AllTexts(ByVal oParent As Control) As IEnumerable(Of String)
+        Return oParent.Controls.Cast(Of Control).SelectMany(Function(c) {c.Text}.Concat(AllTexts(c)))
+    End Function
+
+End Module
