@@ -401,6 +401,60 @@ Partial Public Class FRMVEPEVE_F
             sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
+
+    Public Overridable Sub FRMVEPEVE_F_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim sErrore As String
+        Try
+            InitControls()
+            oClePeve.Apri(DittaCorrente, dsPeve)
+            cbTb_vacurad.DataSource = oClePeve.ListaVacurad()
+            cbTb_vacurad.ValueMember = "cod"
+            cbTb_vacurad.DisplayMember = "descr"
+            dcPeve.DataSource = dsPeve.Tables("TABPEVE")
+            NTSFormAddDataBinding(dcPeve, Me)
+        Catch ex As Exception
+            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    ' Ends the edit in progress and writes the settings; False when they could not be written.
+    Public Overridable Function Salva() As Boolean
+        Me.Validate()
+        dcPeve.EndEdit()
+        Return oClePeve.Salva()
+    End Function
+
+    Public Overridable Sub tlbSalva_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbSalva.ItemClick
+        Dim sErrore As String
+        Try
+            Salva()
+        Catch ex As Exception
+            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub tlbRipristina_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbRipristina.ItemClick
+        Dim sErrore As String
+        Try
+            ' Drops the changes not yet saved and shows the stored values again.
+            dcPeve.CancelEdit()
+            dsPeve.RejectChanges()
+            dcPeve.ResetBindings(False)
+        Catch ex As Exception
+            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        End Try
+    End Sub
+
+    Public Overridable Sub tlbGuida_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbGuida.ItemClick
+        ' Simulates F1 so help opens through normal key handling.
+        SendKeys.SendWait("{F1}")
+    End Sub
+
+    Public Overridable Sub tlbEsci_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbEsci.ItemClick
+        ' Stops here when Salva fails, so the window stays open with its pending changes.
+        If Not Salva() Then Exit Sub
+        Me.Close()
+    End Sub
 #End Region
 
 End Class

@@ -83,6 +83,20 @@ Namespace SytaVan
             Next
         End Sub
 
+        ''' <summary>
+        ''' Stands in for ContainerControl.Validate, which Mono lacks: the focused editor writes its
+        ''' value to the column it is bound to.
+        ''' </summary>
+        Public Shadows Function Validate() As Boolean
+            Dim ctl As Control = FindFocused(Me)
+            If ctl IsNot Nothing Then
+                For Each oBinding As Binding In ctl.DataBindings
+                    oBinding.WriteValue()
+                Next
+            End If
+            Return True
+        End Function
+
         ''' <summary>The value of an editor's text for a column of type oType: DBNull when empty, oOld when not valid.</summary>
         Private Shared Function ParseValue(ByVal strText As String, ByVal oType As Type, ByVal oOld As Object) As Object
             Dim dValue As Date, lValue As Long

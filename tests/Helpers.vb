@@ -21,6 +21,36 @@ Friend Module Helpers
         Return CType(frm.Controls.Find(strName, True)(0), T)
     End Function
 
+    ''' <summary>Shows the page of control strName and gives it the focus, as a user's click does.</summary>
+    Friend Function Clicca(ByVal frm As Form, ByVal strName As String) As Control
+        Dim ctl As Control = frm.Controls.Find(strName, True)(0)
+        Dim pag As Control = ctl
+        While Not TypeOf pag Is TabPage
+            pag = pag.Parent
+        End While
+        CType(pag.Parent, TabControl).SelectedTab = CType(pag, TabPage)
+        ctl.Focus()
+        Application.DoEvents()
+        Return ctl
+    End Function
+
+    ''' <summary>Types strText into editor strName, as a user does once the field has the focus.</summary>
+    Friend Sub Digita(ByVal frm As Form, ByVal strName As String, ByVal strText As String)
+        Dim ed As Control = Clicca(frm, strName)
+        Assert.True(ed.Focused, "focus " & strName)
+        ed.Text = strText
+    End Sub
+
+    ''' <summary>The stored value of column strColumn of a company's tabpeve row, as text.</summary>
+    Friend Function Salvato(ByVal oApp As CLE__APP, ByVal strColumn As String, Optional ByVal strDitta As String = "PROVA") As String
+        Return oApp.GetTable("SELECT " & strColumn & " FROM tabpeve WHERE codditt = ?", strDitta).Rows(0)(0).ToString
+    End Function
+
+    ''' <summary>The toolbar button (or menu entry) of item strName.</summary>
+    Friend Function ToolButton(ByVal frm As Form, ByVal strName As String) As ToolStripItem
+        Return frm.Controls.OfType(Of ToolStrip).Single.Items.Find(strName, True)(0)
+    End Function
+
     ''' <summary>Runs oAction; when a modal window opens meanwhile, oAnswer answers it. Returns the window's caption and text.</summary>
     Friend Function Answer(ByVal oAction As Action, ByVal oAnswer As Action(Of Form)) As String
         Dim strSeen As String = Nothing
