@@ -115,7 +115,9 @@ Namespace SytaVan
         ''' strIn; the code chosen goes into strIn, a cancelled zoom leaves it as it was.
         ''' </summary>
         Public Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByVal oPatb As CLE__PATB)
-            Dim dttRows As DataTable = NTSTabelle.Lista(oApp, NTSTabelle.Zooms(strZoom), strDitta, oPatb.strTipo, oPatb.strCodPdc)
+            Dim strTable As String = NTSTabelle.Zooms(strZoom)
+            Dim bConti As Boolean = (strTable = "anagra")
+            Dim dttRows As DataTable = NTSTabelle.Lista(oApp, strTable, strDitta, If(bConti, oPatb.strTipo, ""), If(bConti, oPatb.strCodPdc, ""))
             Dim strCode As String = FRM__ZOOM.Scegli(Me, strZoom, dttRows, strIn)
             If strCode IsNot Nothing Then strIn = strCode
         End Sub

@@ -298,6 +298,7 @@ Namespace DevExpress.XtraBars
                     Dim oLinked As BarItem = oLink.Item
                     Dim oMenuItem As New ToolStripMenuItem(oLinked.Caption, oLinked.Glyph, Sub() oLinked.PerformClick())
                     oLinked.Buttons.Add(oMenuItem)
+                    oMenuItem.Name = oLinked.Name
                     oDrop.DropDownItems.Add(oMenuItem)
                 Next
                 oButton = oDrop

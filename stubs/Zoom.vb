@@ -13,7 +13,7 @@ Namespace SytaVan
             {283, {"tabtpbf", ""}}, {127, {"tabcove", ""}}, {128, {"tabcont", ""}}, {200, {"tabmaga", ""}},
             {87, {"tabcaum", ""}}, {193, {"tablist", ""}}}
 
-        ''' <summary>Zoom name: lookup table.</summary>
+        ''' <summary>Zoom name: lookup table. The zooms of accounts (anagra) filter by the type and chart that CLE__PATB gives.</summary>
         Friend ReadOnly Zooms As New Dictionary(Of String, String) From {
             {"ZOOMTABCAUC", "tabcauc"}, {"ZOOMANAGRAS", "anagra"}, {"ZOOMANAGRA", "anagra"}}
 

@@ -31,19 +31,49 @@ Friend Module Helpers
         CType(pag.Parent, TabControl).SelectedTab = CType(pag, TabPage)
         ctl.Focus()
         Application.DoEvents()
+        Assert.True(ctl.Focused, "focus " & strName)
         Return ctl
     End Function
 
     ''' <summary>Types strText into editor strName, as a user does once the field has the focus.</summary>
     Friend Sub Digita(ByVal frm As Form, ByVal strName As String, ByVal strText As String)
         Dim ed As Control = Clicca(frm, strName)
-        Assert.True(ed.Focused, "focus " & strName)
         ed.Text = strText
     End Sub
 
     ''' <summary>The stored value of column strColumn of a company's tabpeve row, as text.</summary>
     Friend Function Salvato(ByVal oApp As CLE__APP, ByVal strColumn As String, Optional ByVal strDitta As String = "PROVA") As String
         Return oApp.GetTable("SELECT " & strColumn & " FROM tabpeve WHERE codditt = ?", strDitta).Rows(0)(0).ToString
+    End Function
+
+    ''' <summary>
+    ''' Clicks editor strName and presses strKeys (names of xdotool), as a user does, while the
+    ''' program's message loop runs.
+    ''' </summary>
+    Friend Sub Premi(ByVal frm As Form, ByVal strName As String, ByVal strKeys As String)
+        Dim pt As Drawing.Point = Clicca(frm, strName).PointToScreen(New Drawing.Point(5, 5))
+        Process.Start("xdotool", "mousemove " & pt.X & " " & pt.Y & " click 1").WaitForExit()
+        Process.Start("xdotool", "key " & strKeys).WaitForExit()
+        Dim oLoop As New ApplicationContext
+        Dim oTimer As New Timer With {.Interval = 500}
+        AddHandler oTimer.Tick, Sub()
+                                    oTimer.Stop()
+                                    oLoop.ExitThread()
+                                End Sub
+        oTimer.Start()
+        Application.Run(oLoop)
+    End Sub
+
+    ''' <summary>Chooses code strCode in an open zoom list and confirms with OK.</summary>
+    Friend Sub ScegliInZoom(ByVal frmZoom As Form, ByVal strCode As String)
+        Dim frm As FRM__ZOOM = CType(frmZoom, FRM__ZOOM)
+        frm.lvLista.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = strCode).Selected = True
+        frm.cmdOk.PerformClick()
+    End Sub
+
+    ''' <summary>The codes an open zoom list shows, the one selected marked with *.</summary>
+    Friend Function CodiciInZoom(ByVal frmZoom As Form) As String
+        Return String.Join(" ", CType(frmZoom, FRM__ZOOM).lvLista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & If(i.Selected, "*", "")))
     End Function
 
     ''' <summary>The toolbar button (or menu entry) of item strName.</summary>
@@ -60,7 +90,8 @@ Friend Module Helpers
                                     Dim frmModal As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso Not aBefore.Contains(f))
                                     If frmModal Is Nothing Then Return
                                     oTimer.Stop()
-                                    strSeen = frmModal.Text & "|" & String.Join("|", AllTexts(frmModal))
+                                    Dim oMessage As Reflection.FieldInfo = frmModal.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                    strSeen = frmModal.Text & "|" & String.Join("|", AllTexts(frmModal)) & "|" & oMessage?.GetValue(frmModal)
                                     oAnswer(frmModal)
                                 End Sub
         oTimer.Start()
