@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>The jobs of FRMVEPEVE, opened through the menu as the start opens it.</summary>
 Public Class FrmvepeveTests
 
@@ -70,12 +68,15 @@ Public Class FrmvepeveTests
     End Sub
 
     <Fact>
-    Public Sub RipristinaDropsUnsavedChanges()
+    Public Sub RipristinaDropsUnsavedChangesAlsoAfterAFailedSave()
         Dim oApp As CLE__APP = NewApp()
         Dim frm As FRM__CHIL = Apri("FRMVEPEVE", oApp)
         CType(Clicca(frm, "ckTb_vscorpo"), CheckBox).Checked = False
+        Digita(frm, "edTb_caunoac", "5")
+        Bloccato(oApp, Sub() Answer(Sub() ToolButton(frm, "tlbSalva").PerformClick(), Sub(f) f.Close()))
         Digita(frm, "edTb_cauemft", "5")
         ToolButton(frm, "tlbRipristina").PerformClick()
+        Assert.Equal("3", Ctl(Of NTSTextBox)(frm, "edTb_caunoac").Text)
         Assert.Equal("1", Ctl(Of NTSTextBox)(frm, "edTb_cauemft").Text)
         Assert.Equal("Fattura emessa", Ctl(Of Label)(frm, "lbXx_cauemft").Text)
         Assert.True(Ctl(Of CheckBox)(frm, "ckTb_vscorpo").Checked)
@@ -101,13 +102,7 @@ Public Class FrmvepeveTests
         Dim frm As FRM__CHIL = Apri("FRMVEPEVE", oApp)
         Digita(frm, "edTb_cauemft", "6")
         Dim strShown As String
-        Using oLock As New SqliteConnection("Data Source=" & oApp.DbFile)
-            oLock.Open()
-            Using oCmd As New SqliteCommand("BEGIN EXCLUSIVE", oLock)
-                oCmd.ExecuteNonQuery()
-            End Using
-            strShown = Answer(Sub() ToolButton(frm, "tlbEsci").PerformClick(), Sub(f) f.Close())
-        End Using
+        Bloccato(oApp, Sub() strShown = Answer(Sub() ToolButton(frm, "tlbEsci").PerformClick(), Sub(f) f.Close()))
         Assert.NotNull(strShown)
         Assert.False(frm.IsDisposed)
         Assert.Equal("6", Ctl(Of NTSTextBox)(frm, "edTb_cauemft").Text)

@@ -1,3 +1,5 @@
+Imports Mono.Data.Sqlite
+
 ''' <summary>Opens the forms as the menu does, on a database made from the shipped scripts, and answers modal windows as a user would.</summary>
 Friend Module Helpers
 
@@ -75,6 +77,17 @@ Friend Module Helpers
     Friend Function CodiciInZoom(ByVal frmZoom As Form) As String
         Return String.Join(" ", CType(frmZoom, FRM__ZOOM).lvLista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & If(i.Selected, "*", "")))
     End Function
+
+    ''' <summary>Runs oAction while another connection holds the database locked for writing.</summary>
+    Friend Sub Bloccato(ByVal oApp As CLE__APP, ByVal oAction As Action)
+        Using oLock As New SqliteConnection("Data Source=" & oApp.DbFile)
+            oLock.Open()
+            Using oCmd As New SqliteCommand("BEGIN EXCLUSIVE", oLock)
+                oCmd.ExecuteNonQuery()
+            End Using
+            oAction()
+        End Using
+    End Sub
 
     ''' <summary>The toolbar button (or menu entry) of item strName.</summary>
     Friend Function ToolButton(ByVal frm As Form, ByVal strName As String) As ToolStripItem
