@@ -10,8 +10,6 @@ Namespace DevExpress.Utils
 
     Public Enum HorzAlignment
         [Default]
-        Near
-        Center
         Far
     End Enum
 
@@ -43,7 +41,6 @@ Namespace DevExpress.LookAndFeel
     Public Enum LookAndFeelStyle
         Flat
         UltraFlat
-        Style3D
     End Enum
 
     Public Class UserLookAndFeel
@@ -212,13 +209,12 @@ Namespace DevExpress.XtraBars
         Public Property ItemShortcut As BarShortcut
         Public Property Name As String = ""
         Public Property Visible As Boolean = True
-        Public Property Enabled As Boolean = True
 
         Public Event ItemClick As ItemClickEventHandler
 
         ''' <summary>Raises ItemClick, as a click on the item does.</summary>
         Public Sub PerformClick()
-            If Enabled Then RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
     End Class
 
