@@ -4,12 +4,7 @@ Public Class FrmvepeveZoomTests
     <Fact>
     Public Sub ZoomOnACausaleWritesTheChosenCode()
         Dim frm As FRMVEPEVE = Apri("FRMVEPEVE")
-        Clicca(frm, "edTb_cauemft")
-        Dim strCodes As String = Nothing
-        Answer(Sub() ToolButton(frm, "tlbZoom").PerformClick(), Sub(f)
-                                                                  strCodes = CodiciInZoom(f)
-                                                                  ScegliInZoom(f, "4")
-                                                              End Sub)
+        Dim strCodes As String = ZoomScegli(frm, "edTb_cauemft", "4")
         Assert.Equal("1* 2 3 4 5 6", strCodes)
         Assert.Equal("4", frm.edTb_cauemft.Text)
         Assert.Equal("Incasso", frm.lbXx_cauemft.Text)
@@ -20,17 +15,8 @@ Public Class FrmvepeveZoomTests
     <Fact>
     Public Sub AccountZoomsListTheAccountsOfTheirTypeAndChart()
         Dim frm As FRMVEPEVE = Apri("FRMVEPEVE")
-        Dim strAccounts As String = Nothing, strCustomers As String = Nothing
-        Clicca(frm, "edTb_concas")
-        Answer(Sub() ToolButton(frm, "tlbZoom").PerformClick(), Sub(f)
-                                                                  strAccounts = CodiciInZoom(f)
-                                                                  ScegliInZoom(f, "4010001")
-                                                              End Sub)
-        Clicca(frm, "edTb_conclpriv")
-        Answer(Sub() ToolButton(frm, "tlbZoom").PerformClick(), Sub(f)
-                                                                  strCustomers = CodiciInZoom(f)
-                                                                  ScegliInZoom(f, "1002")
-                                                              End Sub)
+        Dim strAccounts As String = ZoomScegli(frm, "edTb_concas", "4010001")
+        Dim strCustomers As String = ZoomScegli(frm, "edTb_conclpriv", "1002")
         Assert.Equal("1010001* 4010001 4020001 5010001", strAccounts)
         Assert.Equal("1001* 1002", strCustomers)
         Assert.Equal("Abbuoni attivi", frm.lbXx_concas.Text)
@@ -54,12 +40,7 @@ Public Class FrmvepeveZoomTests
     <Fact>
     Public Sub StandardZoomListsTheTableOfTheEditor()
         Dim frm As FRMVEPEVE = Apri("FRMVEPEVE")
-        Dim strCodes As String = Nothing
-        Clicca(frm, "edTb_ivainc2")
-        Answer(Sub() ToolButton(frm, "tlbZoom").PerformClick(), Sub(f)
-                                                                  strCodes = CodiciInZoom(f)
-                                                                  ScegliInZoom(f, "10")
-                                                              End Sub)
+        Dim strCodes As String = ZoomScegli(frm, "edTb_ivainc2", "10")
         Assert.Equal("10 15 22*", strCodes)
         Assert.Equal("10", frm.edTb_ivainc2.Text)
         Assert.Equal("Aliquota 10%", frm.lbXx_ivainc2.Text)

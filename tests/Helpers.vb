@@ -73,6 +73,17 @@ Friend Module Helpers
         frm.cmdOk.PerformClick()
     End Sub
 
+    ''' <summary>Clicks editor strName, then Zoom, and chooses strCode in the list; returns the codes the list showed.</summary>
+    Friend Function ZoomScegli(ByVal frm As Form, ByVal strName As String, ByVal strCode As String) As String
+        Dim strCodes As String = Nothing
+        Clicca(frm, strName)
+        Answer(Sub() ToolButton(frm, "tlbZoom").PerformClick(), Sub(f)
+                                                                  strCodes = CodiciInZoom(f)
+                                                                  ScegliInZoom(f, strCode)
+                                                              End Sub)
+        Return strCodes
+    End Function
+
     ''' <summary>The codes an open zoom list shows, the one selected marked with *.</summary>
     Friend Function CodiciInZoom(ByVal frmZoom As Form) As String
         Return String.Join(" ", CType(frmZoom, FRM__ZOOM).lvLista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & If(i.Selected, "*", "")))
