@@ -182,7 +182,7 @@ Partial Public Class FRMVEPEVE_F
         '
         'edTb_tipobfrkn
         '
-        Me.edTb_tipobfrkn.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTb_tipobfrkn.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_tipobfrkn.Location = New System.Drawing.Point(236, 141)
         Me.edTb_tipobfrkn.Name = "edTb_tipobfrkn"
         Me.edTb_tipobfrkn.NTSDbField = ""

@@ -602,7 +602,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_ivainc2
         '
-        Me.edTb_ivainc2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_ivainc2.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_ivainc2.EditValue = "0"
         Me.edTb_ivainc2.Location = New System.Drawing.Point(236, 235)
         Me.edTb_ivainc2.Name = "edTb_ivainc2"
@@ -683,7 +683,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_caustib
         '
-        Me.edTb_caustib.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_caustib.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caustib.EditValue = "0"
         Me.edTb_caustib.Location = New System.Drawing.Point(236, 286)
         Me.edTb_caustib.Name = "edTb_caustib"

@@ -513,7 +513,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_conclpriv
         '
-        Me.edTb_conclpriv.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_conclpriv.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conclpriv.EditValue = "0"
         Me.edTb_conclpriv.Location = New System.Drawing.Point(236, 211)
         Me.edTb_conclpriv.Name = "edTb_conclpriv"

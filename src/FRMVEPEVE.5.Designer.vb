@@ -5,7 +5,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_caurfincc
         '
-        Me.edTb_caurfincc.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_caurfincc.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caurfincc.EditValue = "0"
         Me.edTb_caurfincc.Location = New System.Drawing.Point(284, 81)
         Me.edTb_caurfincc.Name = "edTb_caurfincc"
@@ -306,7 +306,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_contrcauz
         '
-        Me.edTb_contrcauz.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTb_contrcauz.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_contrcauz.EditValue = "0"
         Me.edTb_contrcauz.Location = New System.Drawing.Point(284, 264)
         Me.edTb_contrcauz.Name = "edTb_contrcauz"

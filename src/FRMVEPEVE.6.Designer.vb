@@ -144,7 +144,7 @@ Partial Class FRMVEPEVE
         '
         'edTb_contrcas
         '
-        Me.edTb_contrcas.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_contrcas.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_contrcas.EditValue = "0"
         Me.edTb_contrcas.Location = New System.Drawing.Point(284, 3)
         Me.edTb_contrcas.Name = "edTb_contrcas"

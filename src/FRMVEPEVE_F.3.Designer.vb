@@ -154,7 +154,7 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_conabat
         '
-        Me.edTb_conabat.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTb_conabat.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conabat.Location = New System.Drawing.Point(236, 25)
         Me.edTb_conabat.Name = "edTb_conabat"
         Me.edTb_conabat.NTSDbField = ""
@@ -557,7 +557,7 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_vcontro
         '
-        Me.edTb_vcontro.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_vcontro.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_vcontro.Location = New System.Drawing.Point(236, 25)
         Me.edTb_vcontro.Name = "edTb_vcontro"
         Me.edTb_vcontro.NTSDbField = ""

@@ -407,7 +407,7 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_caurfincc
         '
-        Me.edTb_caurfincc.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTb_caurfincc.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_caurfincc.Location = New System.Drawing.Point(284, 69)
         Me.edTb_caurfincc.Name = "edTb_caurfincc"
         Me.edTb_caurfincc.NTSDbField = ""
@@ -456,7 +456,7 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_conivrfp
         '
-        Me.edTb_conivrfp.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.edTb_conivrfp.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_conivrfp.Location = New System.Drawing.Point(284, 47)
         Me.edTb_conivrfp.Name = "edTb_conivrfp"
         Me.edTb_conivrfp.NTSDbField = ""
@@ -505,7 +505,7 @@ Partial Class FRMVEPEVE_F
         '
         'edTb_concrrfp
         '
-        Me.edTb_concrrfp.Cursor = System.Windows.Forms.Cursors.SizeNWSE
+        Me.edTb_concrrfp.Cursor = System.Windows.Forms.Cursors.Default
         Me.edTb_concrrfp.Location = New System.Drawing.Point(284, 25)
         Me.edTb_concrrfp.Name = "edTb_concrrfp"
         Me.edTb_concrrfp.NTSDbField = ""
