@@ -59,7 +59,7 @@ Partial Public Class FRMVEPEVE_F
         ' ###########################################################################################################
 
         ' Gestione eventi provenienti dalle dlls
-        AddHandler DirectCast(oClePeve, CLE__BASN).RemoteEvent, AddressOf GestisciEventiEntity
+        AddHandler oClePeve.RemoteEvent, AddressOf GestisciEventiEntity
 
         ' The handler is attached before Init, so events the entity raises during Init already
         ' reach the form.
