@@ -20,8 +20,7 @@ Partial Public Class FRMVEPEVE
             dcPeve.DataSource = dsPeve.Tables("TABPEVE")
             NTSFormAddDataBinding(dcPeve, Me)
         Catch Err As Exception
-            Dim sError As String
-            sError = GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -42,8 +41,7 @@ Partial Public Class FRMVEPEVE
         Try
             Salva()
         Catch Err As Exception
-            Dim sError As String
-            sError = GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -54,8 +52,7 @@ Partial Public Class FRMVEPEVE
             dsPeve.RejectChanges()
             dcPeve.ResetBindings(False)
         Catch Err As Exception
-            Dim sError As String
-            sError = GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -66,8 +63,7 @@ Partial Public Class FRMVEPEVE
             ' Opens document type setup for the current company.
             oMenu.RunChild("SytaVan", "FRMVERKBF", "", DittaCorrente, "", "BNVERKBF", oCLE, "", True, True)
         Catch Err As Exception
-            Dim sError As String
-            sError = GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(Err, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

@@ -31,7 +31,6 @@ Partial Public Class FRMVEPEVE_F
     ' DateTime	: 29/09/2006
     '---------------------------------------------------------------------------------------
     Public Overridable Sub tlbZoom_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbZoom.ItemClick
-        Dim sErrore As String
         ' Par is created fresh on every click and only one branch below runs per click, so
         ' anything a branch sets on it never carries over into another field's lookup; settings a
         ' branch leaves alone keep whatever CLE__PATB starts with.
@@ -398,12 +397,11 @@ Partial Public Class FRMVEPEVE_F
             ' Any failure here, including a missing first row in dttAnaz, is passed to GestError
             ' with this form and the application's error settings, so the click does not let the
             ' exception escape the handler.
-            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
     Public Overridable Sub FRMVEPEVE_F_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim sErrore As String
         Try
             InitControls()
             oClePeve.Apri(DittaCorrente, dsPeve)
@@ -413,7 +411,7 @@ Partial Public Class FRMVEPEVE_F
             dcPeve.DataSource = dsPeve.Tables("TABPEVE")
             NTSFormAddDataBinding(dcPeve, Me)
         Catch ex As Exception
-            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
@@ -425,23 +423,21 @@ Partial Public Class FRMVEPEVE_F
     End Function
 
     Public Overridable Sub tlbSalva_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbSalva.ItemClick
-        Dim sErrore As String
         Try
             Salva()
         Catch ex As Exception
-            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 
     Public Overridable Sub tlbRipristina_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles tlbRipristina.ItemClick
-        Dim sErrore As String
         Try
             ' Drops the changes not yet saved and shows the stored values again.
             dcPeve.CancelEdit()
             dsPeve.RejectChanges()
             dcPeve.ResetBindings(False)
         Catch ex As Exception
-            sErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
     End Sub
 

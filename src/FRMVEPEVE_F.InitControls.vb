@@ -194,7 +194,7 @@ Partial Public Class FRMVEPEVE_F
         Catch ex As Exception
             ' Setup done before the failing step stays in place. Everything after that step is
             ' skipped, including the script.
-            Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+            CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try
         InitControlsBeginEndInit(Me, True)
     End Sub
