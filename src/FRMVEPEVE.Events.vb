@@ -1,9 +1,4 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLS__LOGIN
-Imports SytaVan.CLS__CONFIG
-Imports SytaVan.CLN_SQL
-Imports SytaVan.CLN__MENU
-Imports SytaVan.CLN_LINK_MANAGER
 
 Partial Public Class FRMVEPEVE
     Inherits FRM__CHIL

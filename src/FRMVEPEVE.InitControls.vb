@@ -1,4 +1,3 @@
-Imports BEVEPEVE
 Imports SytaVan.CLN__STD
 Imports System.Windows.Forms
 

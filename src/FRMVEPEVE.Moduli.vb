@@ -1,7 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Math
 
-Imports SytaVan.CRPE__STDC
 
 Partial Public Class FRMVEPEVE
     Inherits SytaVan.FRM__CHIL

@@ -1,11 +1,4 @@
 Imports System.Data.SqlClient
-Imports SytaVan.CLE__STD
-Imports SytaVan.CLSUTIL
-Imports SytaVan.CLSSTRUTTURE
-Imports SytaVan.CLS_ESTADV
-Imports SytaVan.NTSCONST
-Imports SytaVan.CLSMAGAZZINO
-Imports SytaVan.COSTANTIPEVE
 
 Partial Public Class FRMVEPEVE
     Inherits FRM__CHIL

@@ -1,4 +1,3 @@
-Imports SytaVan.CLDLINGUE
 Imports System.Windows.Forms
 
 Partial Public Class FRMVEPEVE

@@ -1,9 +1,3 @@
-Imports BE__MENU
-Imports BE__CZOO
-Imports BN__STD
-Imports BEVEPEVE
-Imports BN__CHIL
-Imports BE__FRWK
 Imports DevExpress.XtraBars
 
 

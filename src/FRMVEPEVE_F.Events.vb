@@ -1,15 +1,11 @@
 Imports System
 Imports System.Data.OleDb
 Imports System.Data.SqlClient
-Imports System.Web.Security.FormsAuthentication
 Imports System.Math
 
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLN__SQL
 Imports SytaVan.CLE__CLDP
 Imports SytaVan.CLE__PATB
-Imports SytaVan.CLE_STAMPA
-Imports SytaVan.CLU_STRINGNUMBER
 
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -18,8 +14,6 @@ Imports System.Data.SqlTypes
 Imports System.Net.Mail
 
 Imports DevExpress.XtraEditors
-Imports DevExpress.XtraScheduler
-Imports DevExpress.XtraReports.UI
 Imports DevExpress.Utils
 
 Partial Public Class FRMVEPEVE_F

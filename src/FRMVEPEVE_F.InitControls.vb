@@ -1,18 +1,4 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLDP__STD
-Imports SytaVan.CLR__STD
-Imports SytaVan.CLI__STD
-Imports SytaVan.CLI___STR
-Imports SytaVan.CLE__STD
-Imports SytaVan.CLE__VDT
-Imports SytaVan.CLM__STD
-Imports SytaVan.CLSC_STD
-Imports SytaVan.CLOD_STD
-Imports SytaVan.CLSC_DOC
-Imports SytaVan.CLU__STR
-Imports SytaVan.CLOG_STD
-Imports SytaVan.CLOC__STD
-Imports SytaVan.CLU_KBFR
 
 Partial Public Class FRMVEPEVE_F
     Inherits FRM__CHIL

@@ -1,6 +1,4 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLE__CLN
-Imports SytaVan.CLI__CLN
 Imports System.Data.SqlClient
 Imports DevExpress.XtraEditors
 

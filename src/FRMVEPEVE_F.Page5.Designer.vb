@@ -1,5 +1,4 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLE__APPLICATION
 Imports System.ComponentModel
 
 Partial Public Class FRMVEPEVE_F

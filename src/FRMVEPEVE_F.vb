@@ -1,7 +1,4 @@
 Imports SytaVan.CLN__STD
-Imports SytaVan.CLE__APPLICAZIONE
-Imports SytaVan.CLDP__DESCPARA
-Imports SytaVan.CLN__STD.DBOrmLink
 
 Partial Public Class FRMVEPEVE_F
     Inherits SytaVan.FRM__CHIL
